@@ -104,7 +104,7 @@ Public Class Form2
                                     Dim position3 As String = Mid(f.name, 1, 3)
 
                                     If position3 = "ddd" Then
-                                        f.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\refresh.png")
+                                        f.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/refresh.png")
                                     End If
                                 End If
                             Next
@@ -113,7 +113,7 @@ Public Class Form2
                         ElseIf d.Name.ToString = "TextBox1" Then
                             TextBox1.Text = WebBrowser1.Url.ToString
                             CustomTabControl1.SelectedTab.Text = WebBrowser1.DocumentTitle
-                            PictureBox5.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\refresh.png")
+                            PictureBox5.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/refresh.png")
                         End If
 
                     End If
@@ -218,11 +218,11 @@ Public Class Form2
             If TypeOf d Is PictureBox Then
                 Dim position As String = Mid(d.name, 1, 3)
                 If position = "abc" Then
-                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\prec_push.png")
+                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/prec_push.png")
                 End If
             End If
         Next
-        PictureBox1.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\prec_push.png")
+        PictureBox1.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/prec_push.png")
     End Sub
 
     Private Sub PictureBox1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseUp
@@ -231,11 +231,11 @@ Public Class Form2
             If TypeOf d Is PictureBox Then
                 Dim position As String = Mid(d.name, 1, 3)
                 If position = "abc" Then
-                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\prec.png")
+                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/prec.png")
                 End If
             End If
         Next
-        PictureBox1.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\prec.png")
+        PictureBox1.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/prec.png")
     End Sub
 
     Private Sub PictureBox2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseDown
@@ -244,11 +244,11 @@ Public Class Form2
             If TypeOf d Is PictureBox Then
                 Dim position As String = Mid(d.name, 1, 3)
                 If position = "cde" Then
-                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\suiv_push.png")
+                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/suiv_push.png")
                 End If
             End If
         Next
-        PictureBox2.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\suiv_push.png")
+        PictureBox2.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/suiv_push.png")
     End Sub
 
     Private Sub PictureBox2_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseUp
@@ -257,11 +257,11 @@ Public Class Form2
             If TypeOf d Is PictureBox Then
                 Dim position As String = Mid(d.name, 1, 3)
                 If position = "cde" Then
-                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\suiv.png")
+                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/suiv.png")
                 End If
             End If
         Next
-        PictureBox2.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\suiv.png")
+        PictureBox2.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/suiv.png")
     End Sub
 
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
@@ -270,7 +270,7 @@ Public Class Form2
             If TypeOf d Is PictureBox Then
                 Dim position As String = Mid(d.name, 1, 3)
                 If position = "ddd" Then
-                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\arreter.png")
+                    d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/arreter.png")
                 End If
                 For Each c As Object In CustomTabControl1.SelectedTab.Controls
                     If TypeOf c Is WebBrowser Then
@@ -282,7 +282,7 @@ Public Class Form2
             End If
         Next
         WebBrowser1.Refresh()
-        PictureBox5.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\icones\arreter.png")
+        PictureBox5.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/arreter.png")
     End Sub
 
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
