@@ -59,15 +59,17 @@ Namespace Global.System.Windows.Forms
             MyBase.OnDrawItem(e)
         End Sub
 
-        Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
-            MyBase.OnMouseClick(e)
-            If Not DisplayStyleProvider.ShowTabCloser Then Return
-            For index As Integer = 0 To TabCount - 1
-                If Fermeture(index).Contains(e.Location) Then
-                    TabPages.RemoveAt(index)
-                    Return
-                End If
-            Next
+        ' A click on a closer removes its tab before the tab control would select it.
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If DisplayStyleProvider.ShowTabCloser Then
+                For index As Integer = 0 To TabCount - 1
+                    If Fermeture(index).Contains(e.Location) Then
+                        TabPages.RemoveAt(index)
+                        Return
+                    End If
+                Next
+            End If
+            MyBase.OnMouseDown(e)
         End Sub
     End Class
 

@@ -23,13 +23,18 @@ Namespace Global.System.Windows.Forms
         Public Property Url As Uri
         Public Property DocumentTitle As String = ""
 
-        Private ReadOnly texte As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .Dock = DockStyle.Fill}
+        Private ReadOnly texte As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both}
         Private ReadOnly historique As New List(Of Uri)
         Private position As Integer = -1
         Private WithEvents chargement As New Timer With {.Interval = 1}
 
         Public Sub New()
             Controls.Add(texte)
+        End Sub
+
+        Protected Overrides Sub OnClientSizeChanged(ByVal e As EventArgs)
+            texte.Size = ClientSize
+            MyBase.OnClientSizeChanged(e)
         End Sub
 
         Public Sub Navigate(ByVal urlString As String)
