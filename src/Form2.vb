@@ -35,7 +35,7 @@ Public Class Form2
             Dim enregistrer As New SaveFileDialog
             enregistrer.Filter = "Page complete (htm)|*.html*|Images|*.jpg;*.bmp;*.gif|Texte|*.txt"
             enregistrer.FileName = website & "htm"
-            enregistrer.ShowDialog()
+            If enregistrer.ShowDialog() <> DialogResult.OK Then enregistrer.FileName = ""
             nom = enregistrer.FileName 'Affecte à la variable le nom du fichier
             If nom <> "" Then
                 File.WriteAllText(nom, WebBrowser1.Document.Body.InnerHtml)

@@ -38,6 +38,7 @@ Namespace Global.System.Windows.Forms
         Public Sub New()
             DrawMode = TabDrawMode.OwnerDrawFixed
             Padding = New Point(LargeurFermeture, 3)
+            ItemSize = New Size(0, 21)
         End Sub
 
         Public Sub ShowTab(ByVal page As TabPage)
