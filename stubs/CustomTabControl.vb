@@ -38,7 +38,7 @@ Namespace Global.System.Windows.Forms
         Public Sub New()
             DrawMode = TabDrawMode.OwnerDrawFixed
             Padding = New Point(LargeurFermeture, 3)
-            ItemSize = New Size(0, 21)
+            ItemSize = New Size(0, 21) ' the tab row keeps its height when every title is empty
         End Sub
 
         Public Sub ShowTab(ByVal page As TabPage)
