@@ -41,8 +41,8 @@ Namespace Global.System.Windows.Forms
             Dim adresse As Uri = Nothing
             If Path.IsPathRooted(urlString) Then
                 adresse = New Uri(Path.GetFullPath(urlString))
-            ElseIf Not Uri.TryCreate(urlString, UriKind.Absolute, adresse) Then
-                adresse = New Uri("http://" & urlString)
+            ElseIf Not Uri.TryCreate(urlString, UriKind.Absolute, adresse) AndAlso Not Uri.TryCreate("http://" & urlString, UriKind.Absolute, adresse) Then
+                adresse = New Uri("about:blank")
             End If
             historique.RemoveRange(position + 1, historique.Count - position - 1)
             historique.Add(adresse)

@@ -35,6 +35,9 @@ Public Class NavigationTests
             Charge(fenetre, Sub() Entree(fenetre.TextBox1))
             Assert.Equal(New Uri(chemin).ToString(), fenetre.TextBox1.Text)
             Assert.Contains(Path.GetFileName(chemin), fenetre.WebBrowser1.Document.Body.InnerHtml)
+            fenetre.TextBox1.Text = ""
+            Charge(fenetre, Sub() Entree(fenetre.TextBox1))
+            Assert.Equal("about:blank", fenetre.TextBox1.Text)
         End Using
     End Sub
 
