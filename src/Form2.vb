@@ -19,12 +19,20 @@ Public Class Form2
     End Sub
 
     Private Sub EnregistrerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerToolStripMenuItem.Click
+        Dim page As HtmlDocument = Nothing 'Page et adresse de l'onglet affiché
+        Dim adresse As String = TextBox1.Text
+        For Each c As Object In CustomTabControl1.SelectedTab.Controls
+            If TypeOf c Is WebBrowser Then page = c.Document
+            If TypeOf c Is TextBox AndAlso c.Name = "aaa" Then adresse = c.Text
+        Next
+        If page Is Nothing Then Exit Sub
         If nom = "" Then
-            Dim website As String = TextBox1.Text
+            Dim website As String = adresse
             Dim position As Integer = 1
             Dim position2 As Integer = 1
             Dim debut As Integer = 1
             Dim positionWww As Integer = InStr(1, website, "www.")
+            If positionWww = 0 Then positionWww = If(InStr(1, website, "//") > 0, InStr(1, website, "//") - 2, -3)
             website = Mid(website, positionWww + 4)
             While position <> 0
                 position2 = position
@@ -38,10 +46,10 @@ Public Class Form2
             If enregistrer.ShowDialog() <> DialogResult.OK Then enregistrer.FileName = ""
             nom = enregistrer.FileName 'Affecte à la variable le nom du fichier
             If nom <> "" Then
-                File.WriteAllText(nom, WebBrowser1.Document.Body.InnerHtml)
+                File.WriteAllText(nom, page.Body.InnerHtml)
             End If
         Else
-            File.WriteAllText(nom, File.ReadAllText(nom))
+            File.WriteAllText(nom, page.Body.InnerHtml)
         End If
     End Sub
 
@@ -369,7 +377,7 @@ Public Class Form2
         WEB.MinimumSize = New System.Drawing.Size(20, 20)
         WEB.Name = "WebBrowser1"
         WEB.Size = New System.Drawing.Size(1222, 457)
-        WebBrowser1.TabIndex = 1
+        WEB.TabIndex = 1
         TAB.Controls.Add(WEB)
         AddHandler WEB.DocumentTitleChanged, AddressOf WebBrowser1_DocumentTitleChanged1
         AddHandler WEB.DocumentCompleted, AddressOf WebBrowser1_DocumentCompleted1
@@ -452,7 +460,7 @@ Public Class Form2
         myimage7.TabIndex = 20
         myimage7.TabStop = False
         TAB.Controls.Add(myimage7)
-        AddHandler myimage6.Click, AddressOf PictureBox9_Click
+        AddHandler myimage7.Click, AddressOf PictureBox9_Click
 
 
         Dim myimage8 As New PictureBox

@@ -1,6 +1,7 @@
 ' Plain stand-in for the page engine, which Mono's WebBrowser lacks on Linux; a renderer is not rebuilt.
-' It loads a local file or an http(s) page, keeps its title and body HTML, shows the page's text in a
-' read-only text box, and raises the events that Form2 handles, with Back, Forward and Refresh.
+' It loads a local file or an http(s) page, keeps its title and body HTML (no document before the first
+' page), shows the page's text in a read-only text box, and raises the events that Form2 handles, with
+' Back, Forward and Refresh.
 
 Namespace Global.System.Windows.Forms
 
@@ -19,7 +20,7 @@ Namespace Global.System.Windows.Forms
         Public Event DocumentTitleChanged As EventHandler
         Public Event DocumentCompleted As WebBrowserDocumentCompletedEventHandler
 
-        Public ReadOnly Property Document As New HtmlDocument
+        Public Property Document As HtmlDocument
         Public Property Url As Uri
         Public Property DocumentTitle As String = ""
 
@@ -92,6 +93,7 @@ Namespace Global.System.Windows.Forms
                 page = ex.Message
             End Try
             DocumentTitle = Regex.Match(page, "<title[^>]*>(.*?)</title>", RegexOptions.IgnoreCase Or RegexOptions.Singleline).Groups(1).Value.Trim()
+            Document = New HtmlDocument
             Dim corps As Match = Regex.Match(page, "<body[^>]*>(.*)</body>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             Document.Body.InnerHtml = If(corps.Success, corps.Groups(1).Value, page)
             texte.Text = WebUtility.HtmlDecode(Regex.Replace(Document.Body.InnerHtml, "<[^>]*>", ""))

@@ -3,7 +3,7 @@ Public Class FichierTests
     Private propose As String
 
     ' Answers the next file dialog as a user would: types the file name and accepts it, or cancels.
-    Private Sub Repondre(ByVal fenetre As Form2, ByVal fichier As String)
+    Private Function Repondre(ByVal fenetre As Form2, ByVal fichier As String) As Timer
         Dim minuterie As New Timer With {.Interval = 100}
         AddHandler minuterie.Tick,
             Sub()
@@ -20,7 +20,8 @@ Public Class FichierTests
                 End If
             End Sub
         minuterie.Start()
-    End Sub
+        Return minuterie
+    End Function
 
     <Fact>
     Public Sub Ouvrir_ChargeLeFichierChoisi()
@@ -40,6 +41,12 @@ Public Class FichierTests
     <Fact>
     Public Sub Enregistrer_SansFichier_ProposeLeSiteEtEcritLeCorps()
         Using fenetre As Form2 = Ouvrir()
+            Dim cible As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".htm")
+            Dim reponse As Timer = Repondre(fenetre, cible)
+            fenetre.EnregistrerToolStripMenuItem.PerformClick()
+            reponse.Dispose()
+            Assert.False(File.Exists(cible))
+
             fenetre.TextBox1.Text = Page("Site", "Corps")
             Charge(fenetre, Sub() Entree(fenetre.TextBox1))
             fenetre.TextBox1.Text = "http://www.example.com/page"
@@ -49,25 +56,29 @@ Public Class FichierTests
             Assert.Equal("example.htm", propose)
             Assert.False(File.Exists("example.htm"))
 
-            Dim cible As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".htm")
+            Lever(fenetre.PictureBox7, "Click", EventArgs.Empty)
+            Dim adresse As Control = fenetre.CustomTabControl1.SelectedTab.Controls("aaa")
+            adresse.Text = Page("Onglet", "Visible")
+            Charge(fenetre, Sub() Entree(adresse))
+            adresse.Text = "http://www.autre.org/"
             Repondre(fenetre, cible)
             fenetre.EnregistrerToolStripMenuItem.PerformClick()
-            Assert.Equal("<p>Corps</p>", File.ReadAllText(cible))
+            Assert.Equal("autre.htm", propose)
+            Assert.Equal("<p>Visible</p>", File.ReadAllText(cible))
         End Using
     End Sub
 
     <Fact>
-    Public Sub Enregistrer_ApresOuvrir_ReecritLeFichier()
+    Public Sub Enregistrer_ApresOuvrir_EcritLaPageCouranteDansLeFichier()
         Using fenetre As Form2 = Ouvrir()
-            Dim chemin As String = Page("Ouvert", "garde")
-            Dim contenu As String = File.ReadAllText(chemin)
+            Dim chemin As String = Page("Ouvert", "ancien")
             Repondre(fenetre, chemin)
             Charge(fenetre, Sub() fenetre.OuvrirToolStripMenuItem.PerformClick())
-            File.SetLastWriteTime(chemin, New Date(2000, 1, 1))
+            fenetre.TextBox1.Text = Page("Suivante", "nouveau")
+            Charge(fenetre, Sub() Entree(fenetre.TextBox1))
 
             fenetre.EnregistrerToolStripMenuItem.PerformClick()
-            Assert.True(File.GetLastWriteTime(chemin) > New Date(2000, 1, 1))
-            Assert.Equal(contenu, File.ReadAllText(chemin))
+            Assert.Equal("<p>nouveau</p>", File.ReadAllText(chemin))
         End Using
     End Sub
 
