@@ -13,7 +13,7 @@ Public Class Form2
         choix.ShowDialog()   'Affiche la boîte de dialogue
 
         nom = choix.FileName 'Affecte à la variable le nom du fichier
-        If nom = "" = False Then
+        If nom <> "" Then
             WebBrowser1.Navigate(nom)
         End If
     End Sub
@@ -340,11 +340,8 @@ Public Class Form2
         TAB.Size = New System.Drawing.Size(1224, 507)
         TAB.TabIndex = 0
 
-        Dim file As Image
-        file = PictureBox1.Image
-
         myimage1.BackColor = Color.Transparent
-        myimage1.Image = file
+        myimage1.Image = PictureBox1.Image
         myimage1.Location = New System.Drawing.Point(2, 11)
         myimage1.Name = "abc"
         myimage1.Size = New System.Drawing.Size(32, 32)
