@@ -118,7 +118,7 @@ Public Class Form2
                             Next
 
 
-                        ElseIf d.Name.ToString = "TextBox1" Then
+                        ElseIf d.Name = "TextBox1" Then
                             TextBox1.Text = WebBrowser1.Url.ToString
                             CustomTabControl1.SelectedTab.Text = WebBrowser1.DocumentTitle
                             PictureBox5.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/refresh.png")
@@ -147,7 +147,7 @@ Public Class Form2
                             d.Text = c.Url.ToString
                             CustomTabControl1.SelectedTab.Text = c.DocumentTitle
 
-                        ElseIf d.Name.ToString = "TextBox1" Then
+                        ElseIf d.Name = "TextBox1" Then
                             TextBox1.Text = WebBrowser1.Url.ToString
                             CustomTabControl1.SelectedTab.Text = WebBrowser1.DocumentTitle
 
@@ -179,7 +179,7 @@ Public Class Form2
                             End If
 
 
-                        ElseIf d.Name.ToString = "TextBox1" Then
+                        ElseIf d.Name = "TextBox1" Then
                             If Asc(e.KeyChar) = 13 Then
                                 WebBrowser1.Navigate(d.Text)
                             End If
@@ -207,7 +207,7 @@ Public Class Form2
                             End If
 
 
-                        ElseIf d.Name.ToString = "TextBox2" Then
+                        ElseIf d.Name = "TextBox2" Then
                             If Asc(e.KeyChar) = 13 Then
                                 WebBrowser1.Navigate("http://www.google.fr/search?q=" + TextBox2.Text)
                             End If
@@ -305,7 +305,7 @@ Public Class Form2
                             c.Navigate(d.Text)
 
 
-                        ElseIf d.Name.ToString = "TextBox1" Then
+                        ElseIf d.Name = "TextBox1" Then
 
                             WebBrowser1.Navigate(d.Text)
 
@@ -367,9 +367,9 @@ Public Class Form2
         AddHandler myimage2.Click, AddressOf PictureBox2_Click
 
 
-        WEB.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
-          Or System.Windows.Forms.AnchorStyles.Left) _
-          Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        WEB.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom _
+          Or System.Windows.Forms.AnchorStyles.Left _
+          Or System.Windows.Forms.AnchorStyles.Right
         WEB.Location = New System.Drawing.Point(2, 51)
         WEB.MinimumSize = New System.Drawing.Size(20, 20)
         WEB.Name = "WebBrowser1"
@@ -381,8 +381,8 @@ Public Class Form2
         AddHandler WEB.Navigating, AddressOf WebBrowser1_Navigating1
 
 
-        tex.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
-            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        tex.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left _
+            Or System.Windows.Forms.AnchorStyles.Right
         tex.BorderStyle = System.Windows.Forms.BorderStyle.None
         tex.Location = New System.Drawing.Point(236, 18)
         tex.Multiline = True
@@ -392,9 +392,9 @@ Public Class Form2
         TAB.Controls.Add(tex)
         AddHandler tex.KeyPress, AddressOf TextBox1_KeyPress
 
-        myimage3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
-           Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        myimage3.Image = CType(PictureBox4.Image.Clone(), System.Drawing.Image)
+        myimage3.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left _
+           Or System.Windows.Forms.AnchorStyles.Right
+        myimage3.Image = PictureBox4.Image.Clone()
         myimage3.Location = New System.Drawing.Point(214, 11)
         myimage3.Name = "PictureBox4"
         myimage3.Size = New System.Drawing.Size(737, 33)
@@ -403,7 +403,7 @@ Public Class Form2
         myimage3.TabStop = False
         TAB.Controls.Add(myimage3)
 
-        tex2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        tex2.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         tex2.BorderStyle = System.Windows.Forms.BorderStyle.None
         tex2.Location = New System.Drawing.Point(1028, 19)
         tex2.Name = "bbb"
@@ -413,8 +413,8 @@ Public Class Form2
         AddHandler tex2.KeyPress, AddressOf TextBox2_KeyPress
 
 
-        myimage4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        myimage4.Image = CType(PictureBox3.Image.Clone(), System.Drawing.Image)
+        myimage4.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
+        myimage4.Image = PictureBox3.Image.Clone()
         myimage4.Location = New System.Drawing.Point(1004, 11)
         myimage4.Name = "PictureBox3"
         myimage4.Size = New System.Drawing.Size(217, 27)
@@ -424,7 +424,7 @@ Public Class Form2
         TAB.Controls.Add(myimage4)
 
 
-        myimage5.Image = CType(PictureBox5.Image.Clone(), System.Drawing.Image)
+        myimage5.Image = PictureBox5.Image.Clone()
         myimage5.BackgroundImage = ImageClone
         myimage5.Location = New System.Drawing.Point(78, 11)
         myimage5.Name = "ddd"
@@ -436,7 +436,7 @@ Public Class Form2
         AddHandler myimage5.Click, AddressOf PictureBox5_Click
 
 
-        myimage6.Image = CType(PictureBox7.Image.Clone(), System.Drawing.Image)
+        myimage6.Image = PictureBox7.Image.Clone()
         myimage6.BackgroundImage = ImageClone
         myimage6.Location = New System.Drawing.Point(116, 11)
         myimage6.Name = "PictureBox7"
@@ -448,7 +448,7 @@ Public Class Form2
         AddHandler myimage6.Click, AddressOf PictureBox7_Click
 
         Dim myimage7 As New PictureBox
-        myimage7.Image = CType(PictureBox9.Image.Clone(), System.Drawing.Image)
+        myimage7.Image = PictureBox9.Image.Clone()
         myimage7.BackgroundImage = ImageClone
         myimage7.Location = New System.Drawing.Point(154, 11)
         myimage7.Name = "PictureBox9"
@@ -461,7 +461,7 @@ Public Class Form2
 
 
         Dim myimage8 As New PictureBox
-        myimage8.Image = CType(PictureBox6.Image.Clone(), System.Drawing.Image)
+        myimage8.Image = PictureBox6.Image.Clone()
         myimage8.BackgroundImage = ImageClone
         myimage8.Location = New System.Drawing.Point(957, 11)
         myimage8.Name = "PictureBox6"
