@@ -174,13 +174,13 @@ Public Class Form2
                         Dim position As String = Mid(d.name, 1, 3)
 
                         If position = "aaa" Then
-                            If Asc(e.KeyChar) = 13 Then
+                            If Asc(e.KeyChar) = Keys.Enter Then
                                 c.Navigate(d.Text)
                             End If
 
 
                         ElseIf d.Name = "TextBox1" Then
-                            If Asc(e.KeyChar) = 13 Then
+                            If Asc(e.KeyChar) = Keys.Enter Then
                                 WebBrowser1.Navigate(d.Text)
                             End If
                         End If
@@ -202,13 +202,13 @@ Public Class Form2
                     If TypeOf c Is WebBrowser Then
                         Dim position As String = Mid(d.name, 1, 3)
                         If position = "bbb" Then
-                            If Asc(e.KeyChar) = 13 Then
+                            If Asc(e.KeyChar) = Keys.Enter Then
                                 c.Navigate("http://www.google.fr/search?q=" + d.Text)
                             End If
 
 
                         ElseIf d.Name = "TextBox2" Then
-                            If Asc(e.KeyChar) = 13 Then
+                            If Asc(e.KeyChar) = Keys.Enter Then
                                 WebBrowser1.Navigate("http://www.google.fr/search?q=" + TextBox2.Text)
                             End If
                         End If

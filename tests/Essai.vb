@@ -22,7 +22,7 @@ Friend Module Essai
     End Sub
 
     Friend Sub Entree(ByVal boite As TextBox)
-        Lever(boite, "KeyPress", New KeyPressEventArgs(ChrW(13)))
+        Lever(boite, "KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
     End Sub
 
     Friend Sub Attendre(ByVal condition As Func(Of Boolean))
