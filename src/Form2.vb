@@ -29,17 +29,17 @@ Public Class Form2
         If nom = "" Then
             Dim website As String = adresse
             Dim position As Integer = 1
-            Dim position2 As Integer = 1
+            Dim dernierPoint As Integer = 1
             Dim debut As Integer = 1
             Dim positionWww As Integer = InStr(1, website, "www.")
             If positionWww = 0 Then positionWww = If(InStr(1, website, "//") > 0, InStr(1, website, "//") - 2, -3)
             website = Mid(website, positionWww + 4)
             While position <> 0
-                position2 = position
+                dernierPoint = position
                 position = InStr(debut, website, ".")
                 debut = debut + 1
             End While
-            website = Mid(website, 1, position2)
+            website = Mid(website, 1, dernierPoint)
             Dim enregistrer As New SaveFileDialog
             enregistrer.Filter = "Page complete (htm)|*.html*|Images|*.jpg;*.bmp;*.gif|Texte|*.txt"
             enregistrer.FileName = website & "htm"
@@ -103,15 +103,15 @@ Public Class Form2
                 For Each d As Object In CustomTabControl1.SelectedTab.Controls
 
                     If TypeOf d Is TextBox Then
-                        Dim position As String = Mid(d.name, 1, 3)
-                        If position = "aaa" Then
+                        Dim prefixe As String = Mid(d.name, 1, 3)
+                        If prefixe = "aaa" Then
                             d.Text = c.Url.ToString
                             CustomTabControl1.SelectedTab.Text = c.DocumentTitle
                             For Each f As Object In CustomTabControl1.SelectedTab.Controls
                                 If TypeOf f Is PictureBox Then
-                                    Dim position3 As String = Mid(f.name, 1, 3)
+                                    Dim prefixeImage As String = Mid(f.name, 1, 3)
 
-                                    If position3 = "ddd" Then
+                                    If prefixeImage = "ddd" Then
                                         f.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/refresh.png")
                                     End If
                                 End If
@@ -142,8 +142,8 @@ Public Class Form2
                 For Each d As Object In CustomTabControl1.SelectedTab.Controls
 
                     If TypeOf d Is TextBox Then
-                        Dim position As String = Mid(d.name, 1, 3)
-                        If position = "aaa" Then
+                        Dim prefixe As String = Mid(d.name, 1, 3)
+                        If prefixe = "aaa" Then
                             d.Text = c.Url.ToString
                             CustomTabControl1.SelectedTab.Text = c.DocumentTitle
 
@@ -171,9 +171,9 @@ Public Class Form2
             If TypeOf d Is TextBox Then
                 For Each c As Object In CustomTabControl1.SelectedTab.Controls
                     If TypeOf c Is WebBrowser Then
-                        Dim position As String = Mid(d.name, 1, 3)
+                        Dim prefixe As String = Mid(d.name, 1, 3)
 
-                        If position = "aaa" Then
+                        If prefixe = "aaa" Then
                             If Asc(e.KeyChar) = Keys.Enter Then
                                 c.Navigate(d.Text)
                             End If
@@ -200,8 +200,8 @@ Public Class Form2
             If TypeOf d Is TextBox Then
                 For Each c As Object In CustomTabControl1.SelectedTab.Controls
                     If TypeOf c Is WebBrowser Then
-                        Dim position As String = Mid(d.name, 1, 3)
-                        If position = "bbb" Then
+                        Dim prefixe As String = Mid(d.name, 1, 3)
+                        If prefixe = "bbb" Then
                             If Asc(e.KeyChar) = Keys.Enter Then
                                 c.Navigate("http://www.google.fr/search?q=" + d.Text)
                             End If
@@ -224,8 +224,8 @@ Public Class Form2
         For Each d As Object In CustomTabControl1.SelectedTab.Controls
 
             If TypeOf d Is PictureBox Then
-                Dim position As String = Mid(d.name, 1, 3)
-                If position = "abc" Then
+                Dim prefixe As String = Mid(d.name, 1, 3)
+                If prefixe = "abc" Then
                     d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/prec_push.png")
                 End If
             End If
@@ -237,8 +237,8 @@ Public Class Form2
         For Each d As Object In CustomTabControl1.SelectedTab.Controls
 
             If TypeOf d Is PictureBox Then
-                Dim position As String = Mid(d.name, 1, 3)
-                If position = "abc" Then
+                Dim prefixe As String = Mid(d.name, 1, 3)
+                If prefixe = "abc" Then
                     d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/prec.png")
                 End If
             End If
@@ -250,8 +250,8 @@ Public Class Form2
         For Each d As Object In CustomTabControl1.SelectedTab.Controls
 
             If TypeOf d Is PictureBox Then
-                Dim position As String = Mid(d.name, 1, 3)
-                If position = "cde" Then
+                Dim prefixe As String = Mid(d.name, 1, 3)
+                If prefixe = "cde" Then
                     d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/suiv_push.png")
                 End If
             End If
@@ -263,8 +263,8 @@ Public Class Form2
         For Each d As Object In CustomTabControl1.SelectedTab.Controls
 
             If TypeOf d Is PictureBox Then
-                Dim position As String = Mid(d.name, 1, 3)
-                If position = "cde" Then
+                Dim prefixe As String = Mid(d.name, 1, 3)
+                If prefixe = "cde" Then
                     d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/suiv.png")
                 End If
             End If
@@ -276,8 +276,8 @@ Public Class Form2
         For Each d As Object In CustomTabControl1.SelectedTab.Controls
 
             If TypeOf d Is PictureBox Then
-                Dim position As String = Mid(d.name, 1, 3)
-                If position = "ddd" Then
+                Dim prefixe As String = Mid(d.name, 1, 3)
+                If prefixe = "ddd" Then
                     d.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/icones/arreter.png")
                 End If
                 For Each c As Object In CustomTabControl1.SelectedTab.Controls
@@ -298,9 +298,9 @@ Public Class Form2
             If TypeOf d Is TextBox Then
                 For Each c As Object In CustomTabControl1.SelectedTab.Controls
                     If TypeOf c Is WebBrowser Then
-                        Dim position As String = Mid(d.name, 1, 3)
+                        Dim prefixe As String = Mid(d.name, 1, 3)
 
-                        If position = "aaa" Then
+                        If prefixe = "aaa" Then
 
                             c.Navigate(d.Text)
 
